@@ -34,10 +34,10 @@ Public Class MainForm
         panel1.Width = Me.Width - 2
         panel1.Left = 1
         espaco = 15
-        ' The two pin rows split what is left of the form height after the labels, the centre
+        ' The two pin rows split what is left of the client height after the labels, the centre
         ' picture, the button row and a 15-pixel margin. The / gives a Double, which is rounded to
         ' an Integer when it is assigned.
-        panel1.Height = (Me.Height - label1.Height - label2.Height - pictureBox17.Height - label3.Height - button1.Height - espaco) / 2
+        panel1.Height = (Me.ClientSize.Height - label1.Height - label2.Height - pictureBox17.Height - label3.Height - button1.Height - espaco) / 2
         a1.Height = panel1.Height
         a1.Top = 0
         a1.Left = 1
@@ -160,8 +160,8 @@ Public Class MainForm
         ' Each button takes half the form width. button2 is right-aligned so the pair spans the
         ' whole form.
         button1.Width = Me.Width / 2
-        ' The buttons sit on the bottom edge of the form, measured from the form's outer height.
-        button1.Top = Me.Height - button1.Height
+        ' The buttons sit on the bottom edge of the client area.
+        button1.Top = Me.ClientSize.Height - button1.Height
         button2.Width = Me.Width / 2
         button2.Left = Me.Width - button2.Width
         button2.Top = button1.Top
