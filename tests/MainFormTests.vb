@@ -91,11 +91,19 @@ Public Class MainFormTests
         Using form As New MainForm
             form.Show()
             Dim about As Form = Nothing
+            Dim stuck As Boolean = False
+            ' The About window's own button should close it; where it stays open, it is closed here
+            ' so that the test fails instead of waiting for ever.
             Dim handler As EventHandler = Sub(s, e)
                                               For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-                                                  If TypeOf f Is About AndAlso f.Modal Then
-                                                      about = f
-                                                      CType(Find(f, "button1"), Button).PerformClick()
+                                                  If TypeOf f Is About AndAlso f.Modal AndAlso f.Visible Then
+                                                      If about Is Nothing Then
+                                                          about = f
+                                                          CType(Find(f, "button1"), Button).PerformClick()
+                                                      Else
+                                                          stuck = True
+                                                          f.Close()
+                                                      End If
                                                   End If
                                               Next
                                           End Sub
@@ -106,6 +114,7 @@ Public Class MainFormTests
                 RemoveHandler Application.Idle, handler
             End Try
             Assert.NotNull(about)
+            Assert.False(stuck)
             Assert.False(about.Visible)
         End Using
     End Sub
