@@ -13,7 +13,7 @@ Public Class MainFormTests
     End Function
 
     Shared Function Colour(ByVal form As Form, ByVal n As Integer) As Image
-        Return CType(Find(form, "pictureBox" & n), PictureBox).Image
+        Return Pin(form, "pictureBox" & n)
     End Function
 
     Shared Function Pin(ByVal form As Form, ByVal name As String) As Image
