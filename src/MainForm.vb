@@ -649,6 +649,8 @@ Public Class MainForm
         Dim about As New About
         ' ShowDialog is modal: the main form takes no clicks until the window it opens is closed.
         about.ShowDialog()
+        ' Closing a modal window only hides it, so it is disposed here.
+        about.Dispose()
     End Sub
 
 End Class

@@ -116,6 +116,7 @@ Public Class MainFormTests
             Assert.NotNull(about)
             Assert.False(stuck)
             Assert.False(about.Visible)
+            Assert.True(about.IsDisposed)
         End Using
     End Sub
 
