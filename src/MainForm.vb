@@ -182,7 +182,7 @@ Public Class MainForm
     Sub A1Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim position As Integer
         Dim flag As Integer
-        Dim a As Integer
+        Dim pin As Integer
 
         flag = 0
 
@@ -197,11 +197,11 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For a = 1 To 8 Step 1
+                For pin = 1 To 8 Step 1
                     ' This pin's own slot is skipped, so only colours held by the other seven pins
                     ' count as taken.
-                    If a <> 1 Then
-                        If index(a) = position Then
+                    If pin <> 1 Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -248,7 +248,7 @@ Public Class MainForm
         Dim a As Integer = 2
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -262,9 +262,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -306,7 +306,7 @@ Public Class MainForm
         Dim a As Integer = 3
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -320,9 +320,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -363,7 +363,7 @@ Public Class MainForm
         Dim a As Integer = 4
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -377,9 +377,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -420,7 +420,7 @@ Public Class MainForm
         Dim a As Integer = 5
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -434,9 +434,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -478,7 +478,7 @@ Public Class MainForm
         Dim a As Integer = 6
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -492,9 +492,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -536,7 +536,7 @@ Public Class MainForm
         Dim a As Integer = 7
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -550,9 +550,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
@@ -593,7 +593,7 @@ Public Class MainForm
         Dim a As Integer = 8
         Dim position As Integer
         Dim flag As Integer
-        Dim position1 As Integer
+        Dim pin As Integer
 
         flag = 0
         position = index(a)
@@ -607,9 +607,9 @@ Public Class MainForm
                 position = 0
             Else
                 ' Comprobar que no esté la imagen en uso
-                For position1 = 1 To 8 Step 1
-                    If position1 <> a Then
-                        If index(position1) = position Then
+                For pin = 1 To 8 Step 1
+                    If pin <> a Then
+                        If index(pin) = position Then
                             flag = 0
                         End If
                     End If
